@@ -1,20 +1,20 @@
 Public Class Form1
 
 #Region "variables"
-    Dim int As Integer = 33
+    Dim frequency As Integer = 33
 #End Region
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClockTextBox.Text = 2220
-        int = ClockTextBox.Text / 60
+        frequency = ClockTextBox.Text / 60
         ' initial value 37
         MainBackgroundWorker.RunWorkerAsync()
     End Sub
 
     Private Sub MainBackgroundWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles MainBackgroundWorker.DoWork
         While (True)
-            ' int is read again on each pass, so a new pitch starts with the next one-second beep.
-            Console.Beep(int, 1000)
+            ' frequency is read again on each pass, so a new pitch starts with the next one-second beep.
+            Console.Beep(frequency, 1000)
         End While
     End Sub
 
@@ -29,7 +29,7 @@ Public Class Form1
 
         ClockTextBox.Text = intTemp
         ' The quotient is rounded to Integer, so 2320 / 60 = 38.67 gives 39 Hz.
-        int = intTemp / 60
+        frequency = intTemp / 60
 
     End Sub
 
@@ -40,7 +40,7 @@ Public Class Form1
         If intTemp > 2500 Then intTemp = 2500
 
         ClockTextBox.Text = intTemp
-        int = intTemp / 60
+        frequency = intTemp / 60
 
 
     End Sub

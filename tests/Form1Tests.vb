@@ -7,7 +7,7 @@ Imports Xunit
 Public Class Form1Tests
 
     Private Shared Function Pitch(form As Form1) As Integer
-        Return CInt(GetType(Form1).GetField("int", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form))
+        Return CInt(GetType(Form1).GetField("frequency", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form))
     End Function
 
     <Fact>
